@@ -15,13 +15,18 @@ Public Class ROM読込
         If (N64_ROM_読込サイズ.Text = "") Then
             N64_ROM_読込サイズ.Text = "80"
         End If
-        start_adr32 = CInt("&H" & N64_ROM_アドレス上位.Text)
-        i = CInt("&H" & N64_ROM_アドレス下位.Text)
-        ' The & suffix makes 65536 a Long, so the product cannot overflow Integer; "1000" and
-        ' "0000" give &H10000000.
-        adr64bit = start_adr32 * 65536& + i
+        Try
+            start_adr32 = CInt("&H" & N64_ROM_アドレス上位.Text)
+            i = CInt("&H" & N64_ROM_アドレス下位.Text)
+            ' The & suffix makes 65536 a Long, so the product cannot overflow Integer; "1000" and
+            ' "0000" give &H10000000.
+            adr64bit = start_adr32 * 65536& + i
 
-        size32 = CInt("&H" & N64_ROM_読込サイズ.Text)
+            size32 = CInt("&H" & N64_ROM_読込サイズ.Text)
+        Catch ex As InvalidCastException
+            LIST_MSG("16進数で入力してください")
+            Exit Sub
+        End Try
         If (size32 < 128) Then
             size32 = 128
             N64_ROM_読込サイズ.Text = "80"

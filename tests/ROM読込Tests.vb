@@ -52,6 +52,9 @@ Public Class ROM読込Tests
         Assert.Equal(128, 読込("1000", "0000", "7F", "Z64").Length)
         Assert.Equal("80", 画面.N64_ROM_読込サイズ.Text)
         Assert.Equal(&H180, 読込("1000", "0000", "1FF", "Z64").Length)
+        Dim 前 = ReadData
+        Assert.Same(前, 読込("10G0", "0000", "80", "Z64"))
+        Assert.Equal("16進数で入力してください", MyProject.Forms.Form1.ListView1.Items(MyProject.Forms.Form1.ListView1.Items.Count - 1).Text)
     End Sub
 
     <Fact>
